@@ -654,6 +654,7 @@ Public Class liveSync
             MsgBox("No savegames found. Make sure that you have created a savegame first", MsgBoxStyle.Question)
         Else
             wfb_fuse.W3step3.Image = My.Resources.checked_green_icon
+            Mform.MpData.Visible = True
         End If
 
     End Sub
@@ -1048,7 +1049,14 @@ Public Class liveSync
 
     'Workflow vehicle module
     Sub vehicle_module()
-
+        Dim gid As String
+        gid = Mform.MpData.CurrentRow.Cells(0).Value
+        Dim patha = LSpathnet_ip & "Users\" & LSpathnet_usr & LSdocpath & gid & LSgamexml(1)
+        If My.Settings.ipadr = "" Then
+            patha = LSWinuserspath & "" & LSuserpath & LSdocpath & gid & LSgamexml(1)
+        End If
+        Dim doc As XDocument = XDocument.Load(patha)
+        LStsum = doc.Descendants("careerVehicles").Elements("vehicle").Count.ToString
     End Sub
 
     'Sync Selector Bale module

@@ -1,0 +1,3 @@
+Public Class addmod
+
+End Class

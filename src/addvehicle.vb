@@ -1,0 +1,3 @@
+Public Class addvehicle
+
+End Class

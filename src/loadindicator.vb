@@ -1,0 +1,3 @@
+Public Class loadindicator
+
+End Class
