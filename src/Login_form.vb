@@ -22,7 +22,9 @@ Public Class Login_form
             Exit Sub
         End If
         Me.Hide()
-        wfb_fuse.Close()
+        ' Dispose rather than Close: create_lgn disabled the wizard, and Mono ignores Close on a
+        ' disabled form.
+        wfb_fuse.Dispose()
         Dim liveSync As New liveSync
         liveSync.gen_session()
     End Sub

@@ -82,7 +82,7 @@ Partial Class UIselector
         'debtMess
         '
         Me.debtMess.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.debtMess.ForeColor = System.Drawing.Color.DarkRed
+        Me.debtMess.ForeColor = System.Drawing.Color.Orange
         Me.debtMess.Name = "debtMess"
         Me.debtMess.Size = New System.Drawing.Size(500, 30)
         Me.debtMess.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

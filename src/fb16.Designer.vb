@@ -188,6 +188,7 @@ Partial Class fb16
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(102, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(900, 520)
+        Me.ForeColor = System.Drawing.Color.White
         Me.Controls.Add(Me.Lsvisual)
         Me.Controls.Add(Me.Vbox)
         Me.Controls.Add(Me.Panel7)

@@ -63,7 +63,7 @@ Partial Class netdiv
         Me.Nhint.Location = New System.Drawing.Point(20, 80)
         Me.Nhint.Name = "Nhint"
         Me.Nhint.Size = New System.Drawing.Size(340, 30)
-        Me.Nhint.Text = "The address of the PC's C: drive share, ending with a backslash, e.g. \\GAME-PC\C$\"
+        Me.Nhint.Text = "The address ends with a backslash, e.g. \\GAME-PC\C$\"
         '
         'Nsave
         '

@@ -28,10 +28,11 @@ Public Class LoginTests
         RunUi(Sub()
                   Settings.Asave = "Anna"
                   Settings.Psave = "secret"
-                  Settings.wizardsteps = False
-                  Forms.splash.Show()
-                  Pump(300)
+                  Forms.wfb_fuse.Show()
+                  Dim sync As New FarmingBank.liveSync
+                  sync.create_lgn()
                   Dim login = Forms.Login_form
+                  login.Lgn_pagecontrol.SelectedIndex = 0
                   login.Lname.Text = "Anna"
                   login.Lpass.Text = "wrong"
                   Assert.Contains("wrong", Assert.Single(Answering(Sub() login.Lbutton.PerformClick())))
@@ -40,6 +41,7 @@ Public Class LoginTests
                   login.Lpass.Text = "secret"
                   login.Lbutton.PerformClick()
                   Assert.False(login.Visible)
+                  Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) f.Name = "wfb_fuse")
                   Assert.True(Forms.Mform.Visible)
                   Assert.True(Forms.fb16.Button10.Enabled)
               End Sub)
