@@ -107,9 +107,9 @@ Public Class liveSync
     Sub validate()
 
 
-        ' Or evaluates both File.Exists calls. A slot is listed when either copy exists, but which
-        ' copy is read below depends only on whether ipadr is empty.
-        If File.Exists(LSfast_pathdeclare(0)) Or File.Exists(LSfast_pathnetdeclare(0)) Then
+        ' A slot is listed when the copy that is read below exists: the local one when ipadr is
+        ' empty, else the network one.
+        If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(0), LSfast_pathnetdeclare(0))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
                 LSxmlpath.Load(LSfast_pathdeclare(0))
@@ -176,7 +176,7 @@ Public Class liveSync
             On Error Resume Next
         End If
 
-        If File.Exists(LSfast_pathdeclare(1)) Or File.Exists(LSfast_pathnetdeclare(1)) Then
+        If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(1), LSfast_pathnetdeclare(1))) Then
             wfb_fuse.progtext.Text = "Checking slot availability.."
             If My.Settings.ipadr = "" Then
                 LSxmlpath.Load(LSfast_pathdeclare(1))
@@ -228,7 +228,7 @@ Public Class liveSync
 
         End If
 
-        If File.Exists(LSfast_pathdeclare(2)) Or File.Exists(LSfast_pathnetdeclare(2)) Then
+        If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(2), LSfast_pathnetdeclare(2))) Then
             wfb_fuse.progtext.Text = "Checking slot availability.."
             If My.Settings.ipadr = "" Then
                 LSxmlpath.Load(LSfast_pathdeclare(2))
@@ -279,7 +279,7 @@ Public Class liveSync
 
         End If
 
-        If File.Exists(LSfast_pathdeclare(3)) Or File.Exists(LSfast_pathnetdeclare(3)) Then
+        If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(3), LSfast_pathnetdeclare(3))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
                 LSxmlpath.Load(LSfast_pathdeclare(3))
@@ -332,7 +332,7 @@ Public Class liveSync
         End If
 
 
-        If File.Exists(LSfast_pathdeclare(4)) Or File.Exists(LSfast_pathnetdeclare(4)) Then
+        If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(4), LSfast_pathnetdeclare(4))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
                 LSxmlpath.Load(LSfast_pathdeclare(4))
@@ -386,7 +386,7 @@ Public Class liveSync
 
         End If
 
-        If File.Exists(LSfast_pathdeclare(5)) Or File.Exists(LSfast_pathnetdeclare(5)) Then
+        If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(5), LSfast_pathnetdeclare(5))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
                 LSxmlpath.Load(LSfast_pathdeclare(5))
@@ -438,7 +438,7 @@ Public Class liveSync
 
         End If
 
-        If File.Exists(LSfast_pathdeclare(6)) Or File.Exists(LSfast_pathnetdeclare(6)) Then
+        If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(6), LSfast_pathnetdeclare(6))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
                 LSxmlpath.Load(LSfast_pathdeclare(6))
@@ -489,7 +489,7 @@ Public Class liveSync
 
         End If
 
-        If File.Exists(LSfast_pathdeclare(7)) Or File.Exists(LSfast_pathnetdeclare(7)) Then
+        If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(7), LSfast_pathnetdeclare(7))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
                 LSxmlpath.Load(LSfast_pathdeclare(7))
@@ -542,7 +542,7 @@ Public Class liveSync
 
         End If
 
-        If File.Exists(LSfast_pathdeclare(8)) Or File.Exists(LSfast_pathnetdeclare(8)) Then
+        If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(8), LSfast_pathnetdeclare(8))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
                 LSxmlpath.Load(LSfast_pathdeclare(8))
@@ -594,7 +594,7 @@ Public Class liveSync
 
         End If
 
-        If File.Exists(LSfast_pathdeclare(9)) Or File.Exists(LSfast_pathnetdeclare(9)) Then
+        If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(9), LSfast_pathnetdeclare(9))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
                 LSxmlpath.Load(LSfast_pathdeclare(9))
@@ -677,9 +677,9 @@ Public Class liveSync
         gid = Mform.MpData.CurrentRow.Cells(2).Value
         Dim ScrollingText As String = gid
         fb16.Button4.Text = ScrollingText
-        ' Parsed with the current culture's number format. If parsing throws, Button4 keeps the
-        ' raw text set above.
-        Dim valu As Double = Double.Parse(ScrollingText)
+        ' The save writes numbers with a dot decimal, so they are parsed culture-independently.
+        ' If parsing throws, Button4 keeps the raw text set above.
+        Dim valu As Double = Double.Parse(ScrollingText, Globalization.CultureInfo.InvariantCulture)
         fb16.Button4.Text = valu.ToString
 
     End Sub
@@ -928,7 +928,7 @@ Public Class liveSync
             LSattrvalue = LSxmlattrnode.InnerXml
             ' The parsed value is turned into text and back into a Double, so valu holds the loan
             ' as a number.
-            Dim valu As Double = Double.Parse(LSattrvalue).ToString
+            Dim valu As Double = Double.Parse(LSattrvalue, Globalization.CultureInfo.InvariantCulture).ToString
             Dim ScrollingText As String = valu.ToString
 
             ' Compared as a number, so only a loan of exactly 200000 shows the message. Any other
@@ -1031,7 +1031,7 @@ Public Class liveSync
             LSxmlelement = LSxmlpath.DocumentElement
             LSxmlattrnode = LSxmlelement.GetAttributeNode("loan")
             LSattrvalue = LSxmlattrnode.InnerXml
-            Dim valu As Double = Double.Parse(LSattrvalue).ToString
+            Dim valu As Double = Double.Parse(LSattrvalue, Globalization.CultureInfo.InvariantCulture).ToString
             Dim ScrollingText As String = valu.ToString
 
             If valu = "200000" Then

@@ -52,6 +52,8 @@ Public Class Mform
     End Sub
 
     Private Sub MpData_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles MpData.CellClick
+        ' A header click has no row of its own, so CurrentRow would be another row or Nothing.
+        If e.RowIndex < 0 Then Exit Sub
 
         ' This check runs on a click in any cell, not only the Monitor column, so a non-default
         ' map warns on every click in its row.

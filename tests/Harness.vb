@@ -14,7 +14,7 @@ Module Harness
     ''' <summary>The folder with the local profile and the share (drive Z:).</summary>
     Public ReadOnly Folder As String = LayProfile()
 
-    Private Function LayProfile() As String
+    Function LayProfile() As String
         Dim root = AppDomain.CurrentDomain.BaseDirectory
         Do Until Directory.Exists(Path.Combine(root, "stubs"))
             root = Path.GetDirectoryName(root.TrimEnd("/"c))
@@ -83,8 +83,17 @@ Module Harness
         Return texts
     End Function
 
-    ''' <summary>Raises a grid's CellClick as a mouse click on that cell does.</summary>
+    ''' <summary>
+    ''' Raises a grid's CellClick as a mouse click on that cell does, or, for row -1, as .NET does
+    ''' for a click on the column's header, which Mono does not raise.
+    ''' </summary>
     Sub ClickCell(grid As DataGridView, column As Integer, row As Integer)
+        If row < 0 Then
+            Dim key = GetType(DataGridView).GetField("CellClickEvent", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+            Dim events = CType(GetType(ComponentModel.Component).GetProperty("Events", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(grid), ComponentModel.EventHandlerList)
+            CType(events(key), DataGridViewCellEventHandler).Invoke(grid, New DataGridViewCellEventArgs(column, row))
+            Return
+        End If
         grid.CurrentCell = grid.Rows(row).Cells(column)
         GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).
             Invoke(grid, {New DataGridViewCellEventArgs(column, row)})

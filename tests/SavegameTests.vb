@@ -14,6 +14,16 @@ Public Class SavegameTests
     End Sub
 
     <Fact>
+    Sub ShareListsOnlySlotsWhoseNetworkCopyExists()
+        RunUi(Sub()
+                  Environment.CurrentDirectory = LayProfile()
+                  File.Delete("Z:\Users\farmer\Documents\My Games\FarmingSimulator2015\savegame1\careersavegame.xml")
+                  Forms.Mform.Show()
+                  Assert.Equal({"savegame2"}, Forms.Mform.MpData.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value))
+              End Sub, True)
+    End Sub
+
+    <Fact>
     Sub ChooserWithoutSavegamesSaysSoAndShowsNoList()
         RunUi(Sub()
                   Environment.CurrentDirectory = Path.GetTempPath()
@@ -30,6 +40,8 @@ Public Class SavegameTests
                   chooser.Show()
                   Dim warnings = Answering(Sub() ClickCell(chooser.MpData, 1, 1))
                   Assert.Contains("'CustomValley' is not a default Giants map", Assert.Single(warnings))
+                  Assert.False(Forms.fb16.Visible)
+                  Assert.Empty(Answering(Sub() ClickCell(chooser.MpData, chooser.start.Index, -1)))
                   Assert.False(Forms.fb16.Visible)
                   Assert.Empty(Answering(Sub() ClickCell(chooser.MpData, chooser.start.Index, 0)))
                   Assert.True(Forms.fb16.Visible)

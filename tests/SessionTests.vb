@@ -50,6 +50,22 @@ Public Class SessionTests
     End Sub
 
     <Fact>
+    Sub SyncReadsDotDecimalsInCommaCulture()
+        RunUi(Sub()
+                  Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("nl-NL")
+                  Environment.CurrentDirectory = LayProfile()
+                  Dim save = "C:\Users\" & Environment.UserName & "\Documents\My Games\FarmingSimulator2015\savegame1\careersavegame.xml"
+                  File.WriteAllText(save, File.ReadAllText(save).Replace("money=""125000""", "money=""125000.75""").Replace("loan=""200000""", "loan=""200000.00"""))
+                  Dim sync As New FarmingBank.liveSync
+                  sync.gen_session()
+                  PickSlot(0)
+                  Forms.fb16.Button3.PerformClick()
+                  Assert.Equal("125000,75", Forms.fb16.Button4.Text)
+                  Assert.True(Forms.fb16.UIselector1.debtMess.Visible)
+              End Sub)
+    End Sub
+
+    <Fact>
     Sub MoneyValLetsPoundOverDollarOverEuroAndKeepsSignWithoutFlag()
         Dim sync As New FarmingBank.liveSync
         For Each flags In {({True, True, True}, "£ "), ({True, True, False}, "$ "), ({True, False, False}, "€ "), ({False, False, False}, "€ ")}
