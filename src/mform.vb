@@ -28,7 +28,7 @@ Public Class Mform
 
     End Sub
 
-    Private Sub messageform_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Mform_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim liveSync As New liveSync
         liveSync.validate()

@@ -1,9 +1,8 @@
-Imports System.Runtime.Remoting.Channels
 Imports System.Windows.Forms
 
 Public Class wfb_fuse
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub wfb_fuse_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Checking the last slide here fires Wslide4_CheckedChanged, which shows Wnext, so step 2
         ' can start on Wslide1 and Wnext reappears only once Wslide4 is checked again.
         Wslide4.Checked = True
@@ -46,7 +45,7 @@ Public Class wfb_fuse
         W3step2.Image = My.Resources.checked_green_icon
 
     End Sub
-    Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles WlistBox.Click
+    Private Sub WlistBox_Click(sender As Object, e As EventArgs) Handles WlistBox.Click
 
 
         If Not ListItemsBox.Visible Then
@@ -120,7 +119,7 @@ Public Class wfb_fuse
 
     End Sub
 
-    Private Sub nextt_Click(sender As Object, e As EventArgs) Handles Wnext.Click
+    Private Sub Wnext_Click(sender As Object, e As EventArgs) Handles Wnext.Click
 
         ' Wnext moves step 1 to step 2 on its first click and step 2 to step 3 on its second.
         If Wizard1.Visible = True Then
@@ -142,7 +141,7 @@ Public Class wfb_fuse
 
             Wslide1.Checked = True
 
-            wfbButtonbox.BackColor = Color.FromArgb(CInt(CByte(102)), CInt(CByte(153)), CInt(CByte(204)))
+            wfbButtonbox.BackColor = Color.FromArgb(102, 153, 204)
             Wnext.Hide()
             ' Without this exit the code below would hide Wizard2 in the same click.
             Exit Sub
@@ -182,7 +181,7 @@ Public Class wfb_fuse
         Application.Exit()
     End Sub
 
-    Private Sub Wizard3_Paint(sender As Object, e As PaintEventArgs) Handles Wizard4.Paint
+    Private Sub Wizard4_Paint(sender As Object, e As PaintEventArgs) Handles Wizard4.Paint
 
     End Sub
 
