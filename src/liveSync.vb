@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Xml.Serialization
 Imports System.Xml
 
 
@@ -28,16 +27,16 @@ Public Class liveSync
     ''' label.
     ''' </summary>
     Dim LSfast_pathdeclare() As String =
-        {LSWinuserspath & "" & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(1) & LSgamexml(0),
-        LSWinuserspath & "" & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(2) & LSgamexml(0),
-        LSWinuserspath & "" & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(3) & LSgamexml(0),
-        LSWinuserspath & "" & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(4) & LSgamexml(0),
-        LSWinuserspath & "" & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(5) & LSgamexml(0),
-        LSWinuserspath & "" & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(6) & LSgamexml(0),
-        LSWinuserspath & "" & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(7) & LSgamexml(0),
-        LSWinuserspath & "" & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(8) & LSgamexml(0),
-        LSWinuserspath & "" & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(9) & LSgamexml(0),
-        LSWinuserspath & "" & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(10) & LSgamexml(0)}
+        {LSWinuserspath & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(1) & LSgamexml(0),
+        LSWinuserspath & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(2) & LSgamexml(0),
+        LSWinuserspath & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(3) & LSgamexml(0),
+        LSWinuserspath & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(4) & LSgamexml(0),
+        LSWinuserspath & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(5) & LSgamexml(0),
+        LSWinuserspath & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(6) & LSgamexml(0),
+        LSWinuserspath & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(7) & LSgamexml(0),
+        LSWinuserspath & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(8) & LSgamexml(0),
+        LSWinuserspath & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(9) & LSgamexml(0),
+        LSWinuserspath & LSuserpath & LSdocpath & LSsgcount(0) & LSsgcount(10) & LSgamexml(0)}
 
     ''' <summary>
     ''' Field initializers run once when liveSync is created, so a later change to ipadr or unet
@@ -121,18 +120,17 @@ Public Class liveSync
                 'LINQ
                 Dim doc As XDocument = XDocument.Load(LSfast_pathdeclare(0))
                 ' A careerSavegame element without a valid attribute makes this query throw. When
-                ' no element has valid="true", firstmap is Nothing and the map cell stays empty.
+                ' no element has valid="true", m is Nothing and the map cell stays empty.
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 ' progtext doubles as the slot folder name, e.g. "savegame" & "1" gives
                 ' "savegame1". It becomes cell 0 of the row, which animals_module,
                 ' uiselector_module and bale_module join into file paths, so it must stay the bare
                 ' folder name.
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(1)
-                Dim m = firstmap
                 ' Map ids other than Map01 to Map03 are shown unchanged.
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
@@ -154,10 +152,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(1)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -188,10 +185,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(2)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -209,11 +205,10 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(2)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -240,10 +235,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(3)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -261,11 +255,10 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(3)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -292,10 +285,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(4)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -314,10 +306,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(4)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -345,10 +336,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(5)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -368,10 +358,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(5)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -399,10 +388,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(6)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -421,10 +409,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(6)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -451,10 +438,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(7)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -472,10 +458,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(7)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -502,10 +487,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(8)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -524,10 +508,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(8)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -555,10 +538,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(9)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -577,10 +559,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(9)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -607,10 +588,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(10)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -631,10 +611,9 @@ Public Class liveSync
                 Dim mapid = (From d As XElement In doc.Descendants("careerSavegame")
                              Where d.Attribute("valid").Value = "true"
                              Select d.Attribute("mapId").Value)
-                Dim firstmap = mapid.FirstOrDefault()
+                Dim m = mapid.FirstOrDefault()
 
                 wfb_fuse.progtext.Text = LSsgcount(0) & LSsgcount(10)
-                Dim m = firstmap
                 If m = "Map01" Then : m = My.Settings.map01 : End If
                 If m = "Map02" Then : m = My.Settings.map02 : End If
                 If m = "Map03" Then : m = My.Settings.map03 : End If
@@ -691,7 +670,7 @@ Public Class liveSync
         ' Built in both cases, but used only on the network branch.
         Dim patha = LSpathnet_ip & "Users\" & LSpathnet_usr & LSdocpath & gid & LSgamexml(1)
         If My.Settings.ipadr = "" Then
-            Dim doc1 As XDocument = XDocument.Load(LSWinuserspath & "" & LSuserpath & LSdocpath & gid & LSgamexml(1))
+            Dim doc1 As XDocument = XDocument.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(1))
             ' Every element carrying this attribute overwrites the same buttons, so the last one
             ' in vehicles.xml is the one shown.
             For Each att As XAttribute In doc1.Descendants("onCreateLoadedObject").Attributes("numActivePickupObjects")
@@ -712,7 +691,7 @@ Public Class liveSync
 
             Next
 
-            Dim doc2 As XDocument = XDocument.Load(LSWinuserspath & "" & LSuserpath & LSdocpath & gid & LSgamexml(1))
+            Dim doc2 As XDocument = XDocument.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(1))
             For Each att As XAttribute In doc2.Descendants("onCreateLoadedObject").Attributes("manureHeapFillLevel")
 
                 If att.Name = "manureHeapFillLevel" Then
@@ -732,7 +711,7 @@ Public Class liveSync
 
             Next
 
-            Dim doc3 As XDocument = XDocument.Load(LSWinuserspath & "" & LSuserpath & LSdocpath & gid & LSgamexml(1))
+            Dim doc3 As XDocument = XDocument.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(1))
             For Each zelem As XElement In doc3.Descendants("onCreateLoadedObject")
 
 
@@ -835,100 +814,90 @@ Public Class liveSync
         Dim pathA = LSpathnet_ip & "Users\" & LSpathnet_usr & LSdocpath & gid & LSgamexml(0)
 
 
-        ' Reads as (ipadr = "") = True, the same test as in the other modules.
-        If My.Settings.ipadr = "" = True Then
+        If My.Settings.ipadr = "" Then
             'Lokaler Zugriff
             'Sugar Beet
-            Dim doc1 As XDocument = XDocument.Load(LSWinuserspath & "" & LSuserpath & LSdocpath & gid & LSgamexml(0))
+            Dim doc1 As XDocument = XDocument.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(0))
             Dim bv = (From d In doc1.Descendants("careerSavegame").Elements("farmSiloAmounts").Elements("farmSiloAmount")
                                 Where d.Attribute("fillType").Value = "sugarBeet"
                                 Select d.Attribute("amount").Value).FirstOrDefault
 
             Dim split1() As String
-            Dim asval As String = bv
             ' Only the part before the first dot is kept, so "1234.56" is charted as 1234. If the
             ' fill type is missing, bv is Nothing, Split gives one empty string and CInt throws.
             ' Only woodChips below has a "0" fallback.
-            split1 = Split(asval, ".")
+            split1 = Split(bv, ".")
             Dim su = CInt(split1(0))
             fb16.UIselector1.Chart1.Series("storage").Points.AddXY("Sugar Beet", Convert.ToDouble(su))
 
             'wheat
-            Dim doc2 As XDocument = XDocument.Load(LSWinuserspath & "" & LSuserpath & LSdocpath & gid & LSgamexml(0))
+            Dim doc2 As XDocument = XDocument.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(0))
             Dim bv2 = (From d In doc2.Descendants("careerSavegame").Elements("farmSiloAmounts").Elements("farmSiloAmount")
                                   Where d.Attribute("fillType").Value = "wheat"
                                   Select d.Attribute("amount").Value).FirstOrDefault
             Dim split2() As String
-            Dim asval2 As String = bv2
-            split2 = Split(asval2, ".")
+            split2 = Split(bv2, ".")
             Dim suw = CInt(split2(0))
             fb16.UIselector1.Chart1.Series("storage").Points.AddXY("Wheat", Convert.ToDouble(suw))
             'Barley
-            Dim doc3 As XDocument = XDocument.Load(LSWinuserspath & "" & LSuserpath & LSdocpath & gid & LSgamexml(0))
+            Dim doc3 As XDocument = XDocument.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(0))
             Dim bv3 = (From d In doc3.Descendants("careerSavegame").Elements("farmSiloAmounts").Elements("farmSiloAmount")
                                   Where d.Attribute("fillType").Value = "barley"
                                   Select d.Attribute("amount").Value).FirstOrDefault
             Dim split3() As String
-            Dim asval3 As String = bv3
-            split3 = Split(asval3, ".")
+            split3 = Split(bv3, ".")
             Dim sub3 = CInt(split3(0))
             fb16.UIselector1.Chart1.Series("storage").Points.AddXY("Barley", Convert.ToDouble(sub3))
             'Canola
-            Dim doc4 As XDocument = XDocument.Load(LSWinuserspath & "" & LSuserpath & LSdocpath & gid & LSgamexml(0))
+            Dim doc4 As XDocument = XDocument.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(0))
             ' The save calls canola "rape", so the fill type key differs from the chart label.
             Dim bv4 = (From d In doc4.Descendants("careerSavegame").Elements("farmSiloAmounts").Elements("farmSiloAmount")
                                   Where d.Attribute("fillType").Value = "rape"
                                   Select d.Attribute("amount").Value).FirstOrDefault
             Dim split4() As String
-            Dim asval4 As String = bv4
-            split4 = Split(asval4, ".")
+            split4 = Split(bv4, ".")
             Dim su4 = CInt(split4(0))
             fb16.UIselector1.Chart1.Series("storage").Points.AddXY("Canola", Convert.ToDouble(su4))
             'Maize
-            Dim doc5 As XDocument = XDocument.Load(LSWinuserspath & "" & LSuserpath & LSdocpath & gid & LSgamexml(0))
+            Dim doc5 As XDocument = XDocument.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(0))
             Dim bv5 = (From d In doc5.Descendants("careerSavegame").Elements("farmSiloAmounts").Elements("farmSiloAmount")
                                   Where d.Attribute("fillType").Value = "maize"
                                   Select d.Attribute("amount").Value).FirstOrDefault
             Dim split5() As String
-            Dim asval5 As String = bv5
-            split5 = Split(asval5, ".")
+            split5 = Split(bv5, ".")
             Dim su5 = CInt(split5(0))
             fb16.UIselector1.Chart1.Series("storage").Points.AddXY("Maize", Convert.ToDouble(su5))
 
             'Potato
-            Dim doc6 As XDocument = XDocument.Load(LSWinuserspath & "" & LSuserpath & LSdocpath & gid & LSgamexml(0))
+            Dim doc6 As XDocument = XDocument.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(0))
             Dim bv6 = (From d In doc6.Descendants("careerSavegame").Elements("farmSiloAmounts").Elements("farmSiloAmount")
                                   Where d.Attribute("fillType").Value = "potato"
                                   Select d.Attribute("amount").Value).FirstOrDefault
             Dim split6() As String
-            Dim asval6 As String = bv6
-            split6 = Split(asval6, ".")
+            split6 = Split(bv6, ".")
             Dim su6 = CInt(split6(0))
             fb16.UIselector1.Chart1.Series("storage").Points.AddXY("Potatoes", Convert.ToDouble(su6))
 
             'woodchips
-            Dim doc7 As XDocument = XDocument.Load(LSWinuserspath & "" & LSuserpath & LSdocpath & gid & LSgamexml(0))
+            Dim doc7 As XDocument = XDocument.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(0))
             Dim bv7 = (From d In doc7.Descendants("careerSavegame").Elements("farmSiloAmounts").Elements("farmSiloAmount")
                                   Where d.Attribute("fillType").Value = "woodChips"
                                   Select d.Attribute("amount").Value).FirstOrDefault
             Dim split7() As String
-            Dim asval7 As String = bv7
             ' A missing woodChips entry gives Nothing, which equals "" here, so it is charted as
             ' 0.
-            If asval7 = "" Then asval7 = "0"
-            split7 = Split(asval7, ".")
+            If bv7 = "" Then bv7 = "0"
+            split7 = Split(bv7, ".")
             Dim su7 = CInt(split7(0))
             fb16.UIselector1.Chart1.Series("storage").Points.AddXY("Woodchips", Convert.ToDouble(su7))
 
             'loan
 
-            LSxmlpath.Load(LSWinuserspath & "" & LSuserpath & LSdocpath & gid & LSgamexml(0))
+            LSxmlpath.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(0))
             LSxmlelement = LSxmlpath.DocumentElement
             LSxmlattrnode = LSxmlelement.GetAttributeNode("loan")
             LSattrvalue = LSxmlattrnode.InnerXml
-            ' The parsed value is turned into text and back into a Double, so valu holds the loan
-            ' as a number.
-            Dim valu As Double = Double.Parse(LSattrvalue, Globalization.CultureInfo.InvariantCulture).ToString
+            Dim valu As Double = Double.Parse(LSattrvalue, Globalization.CultureInfo.InvariantCulture)
             Dim ScrollingText As String = valu.ToString
 
             ' Compared as a number, so only a loan of exactly 200000 shows the message. Any other
@@ -950,8 +919,7 @@ Public Class liveSync
                                           Select d.Attribute("amount").Value).FirstOrDefault
 
             Dim split1() As String
-            Dim asval As String = bv
-            split1 = Split(asval, ".")
+            split1 = Split(bv, ".")
             Dim su = CInt(split1(0))
             fb16.UIselector1.Chart1.Series("storage").Points.AddXY("Sugar Beet", Convert.ToDouble(su))
 
@@ -962,8 +930,7 @@ Public Class liveSync
                                                Select d.Attribute("amount").Value).FirstOrDefault
 
             Dim split2() As String
-            Dim asval2 As String = bv2
-            split2 = Split(asval2, ".")
+            split2 = Split(bv2, ".")
             Dim suw = CInt(split2(0))
             fb16.UIselector1.Chart1.Series("storage").Points.AddXY("Wheat", Convert.ToDouble(suw))
             'Barley
@@ -973,8 +940,7 @@ Public Class liveSync
                                 Select d.Attribute("amount").Value).FirstOrDefault
 
             Dim split3() As String
-            Dim asval3 As String = bv3
-            split3 = Split(asval3, ".")
+            split3 = Split(bv3, ".")
             Dim sub3 = CInt(split3(0))
             fb16.UIselector1.Chart1.Series("storage").Points.AddXY("Barley", Convert.ToDouble(sub3))
             'Canola
@@ -984,8 +950,7 @@ Public Class liveSync
                            Select d.Attribute("amount").Value).FirstOrDefault
 
             Dim split4() As String
-            Dim asval4 As String = bv4
-            split4 = Split(asval4, ".")
+            split4 = Split(bv4, ".")
             Dim su4 = CInt(split4(0))
             fb16.UIselector1.Chart1.Series("storage").Points.AddXY("Canola", Convert.ToDouble(su4))
             'Maize
@@ -995,8 +960,7 @@ Public Class liveSync
                                                      Select d.Attribute("amount").Value).FirstOrDefault
 
             Dim split5() As String
-            Dim asval5 As String = bv5
-            split5 = Split(asval5, ".")
+            split5 = Split(bv5, ".")
             Dim su5 = CInt(split5(0))
             fb16.UIselector1.Chart1.Series("storage").Points.AddXY("Maize", Convert.ToDouble(su5))
 
@@ -1007,8 +971,7 @@ Public Class liveSync
                         Select d.Attribute("amount").Value).FirstOrDefault
 
             Dim split6() As String
-            Dim asval6 As String = bv6
-            split6 = Split(asval6, ".")
+            split6 = Split(bv6, ".")
             Dim su6 = CInt(split6(0))
             fb16.UIselector1.Chart1.Series("storage").Points.AddXY("Potatoes", Convert.ToDouble(su6))
 
@@ -1019,9 +982,8 @@ Public Class liveSync
                          Select d.Attribute("amount").Value).FirstOrDefault
 
             Dim split7() As String
-            Dim asval7 As String = bv7
-            If asval7 = "" Then asval7 = "0"
-            split7 = Split(asval7, ".")
+            If bv7 = "" Then bv7 = "0"
+            split7 = Split(bv7, ".")
             Dim su7 = CInt(split7(0))
             fb16.UIselector1.Chart1.Series("storage").Points.AddXY("Woodchips", Convert.ToDouble(su7))
 
@@ -1031,7 +993,7 @@ Public Class liveSync
             LSxmlelement = LSxmlpath.DocumentElement
             LSxmlattrnode = LSxmlelement.GetAttributeNode("loan")
             LSattrvalue = LSxmlattrnode.InnerXml
-            Dim valu As Double = Double.Parse(LSattrvalue, Globalization.CultureInfo.InvariantCulture).ToString
+            Dim valu As Double = Double.Parse(LSattrvalue, Globalization.CultureInfo.InvariantCulture)
             Dim ScrollingText As String = valu.ToString
 
             If valu = "200000" Then
@@ -1053,7 +1015,7 @@ Public Class liveSync
         gid = Mform.MpData.CurrentRow.Cells(0).Value
         Dim patha = LSpathnet_ip & "Users\" & LSpathnet_usr & LSdocpath & gid & LSgamexml(1)
         If My.Settings.ipadr = "" Then
-            patha = LSWinuserspath & "" & LSuserpath & LSdocpath & gid & LSgamexml(1)
+            patha = LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(1)
         End If
         Dim doc As XDocument = XDocument.Load(patha)
         LStsum = doc.Descendants("careerVehicles").Elements("vehicle").Count.ToString
@@ -1066,7 +1028,7 @@ Public Class liveSync
         Dim patha = LSpathnet_ip & "Users\" & LSpathnet_usr & LSdocpath & gid & LSgamexml(1)
 
         If My.Settings.ipadr = "" Then
-            Dim doc As XDocument = XDocument.Load(LSWinuserspath & "" & LSuserpath & LSdocpath & gid & LSgamexml(1))
+            Dim doc As XDocument = XDocument.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(1))
             ' Every item needs a className attribute and every Bale item a baleValueScale
             ' attribute, or enumerating this query throws.
             Dim movie = (From d In doc.Descendants("careerVehicles").Elements("item")
@@ -1079,12 +1041,9 @@ Public Class liveSync
             For balecount = 0 To movie.Count - 1
             Next
 
-            Dim movieTitles = movie.FirstOrDefault
-
             fb16.Bales1.Bcount.Text = balecount.ToString & " Bales"
             Dim fval = balecount * 314
-            Dim ScrollingText As String = fval.ToString
-            fb16.Bales1.Label3.Text = LSmval & ScrollingText
+            fb16.Bales1.Label3.Text = LSmval & fval.ToString
         Else
 
             Dim doc As XDocument = XDocument.Load(patha)
@@ -1096,12 +1055,9 @@ Public Class liveSync
             For balecount = 0 To movie.Count - 1
             Next
 
-            Dim movieTitles = movie.FirstOrDefault
-
             fb16.Bales1.Bcount.Text = balecount.ToString & " Bales"
             Dim fval = balecount * 314
-            Dim ScrollingText As String = fval.ToString
-            fb16.Bales1.Label3.Text = LSmval & ScrollingText
+            fb16.Bales1.Label3.Text = LSmval & fval.ToString
         End If
 
     End Sub
