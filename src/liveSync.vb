@@ -61,7 +61,7 @@ Public Class liveSync
     Dim LSmval As String = My.Settings.moneychar
 
     'Savegame Validate Decs
-    Dim LSxmlpath As New XmlDocument()
+    Dim LSxmldoc As New XmlDocument()
     ''' <summary>
     ''' Shared by validate and uiselector_module. Every use reloads the document and overwrites
     ''' these, so after uiselector_module LSattrvalue holds the loan, not the money.
@@ -111,8 +111,8 @@ Public Class liveSync
         If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(0), LSfast_pathnetdeclare(0))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
-                LSxmlpath.Load(LSfast_pathdeclare(0))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathdeclare(0))
+                LSxmlelement = LSxmldoc.DocumentElement
                 ' The root element must carry a money attribute. Otherwise GetAttributeNode
                 ' returns Nothing and the next line throws.
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
@@ -143,8 +143,8 @@ Public Class liveSync
                 Mform.MpData.Rows.Add(StatusCheck)
 
             Else
-                LSxmlpath.Load(LSfast_pathnetdeclare(0))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathnetdeclare(0))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
                 'LINQ
@@ -176,8 +176,8 @@ Public Class liveSync
         If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(1), LSfast_pathnetdeclare(1))) Then
             wfb_fuse.progtext.Text = "Checking slot availability.."
             If My.Settings.ipadr = "" Then
-                LSxmlpath.Load(LSfast_pathdeclare(1))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathdeclare(1))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
                 'LINQ
@@ -196,8 +196,8 @@ Public Class liveSync
                 Mform.MpData.Rows.Add(StatusCheck)
 
             Else
-                LSxmlpath.Load(LSfast_pathnetdeclare(1))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathnetdeclare(1))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
                 'LINQ
@@ -226,8 +226,8 @@ Public Class liveSync
         If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(2), LSfast_pathnetdeclare(2))) Then
             wfb_fuse.progtext.Text = "Checking slot availability.."
             If My.Settings.ipadr = "" Then
-                LSxmlpath.Load(LSfast_pathdeclare(2))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathdeclare(2))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
                 'LINQ
@@ -246,8 +246,8 @@ Public Class liveSync
                 Mform.MpData.Rows.Add(StatusCheck)
 
             Else
-                LSxmlpath.Load(LSfast_pathnetdeclare(2))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathnetdeclare(2))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
                 'LINQ
@@ -275,8 +275,8 @@ Public Class liveSync
         If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(3), LSfast_pathnetdeclare(3))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
-                LSxmlpath.Load(LSfast_pathdeclare(3))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathdeclare(3))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
 
@@ -296,8 +296,8 @@ Public Class liveSync
                 Mform.MpData.Rows.Add(StatusCheck)
             Else
 
-                LSxmlpath.Load(LSfast_pathnetdeclare(3))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathnetdeclare(3))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
 
@@ -326,8 +326,8 @@ Public Class liveSync
         If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(4), LSfast_pathnetdeclare(4))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
-                LSxmlpath.Load(LSfast_pathdeclare(4))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathdeclare(4))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
 
@@ -348,8 +348,8 @@ Public Class liveSync
 
             Else
 
-                LSxmlpath.Load(LSfast_pathnetdeclare(4))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathnetdeclare(4))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
 
@@ -378,8 +378,8 @@ Public Class liveSync
         If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(5), LSfast_pathnetdeclare(5))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
-                LSxmlpath.Load(LSfast_pathdeclare(5))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathdeclare(5))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
 
@@ -399,8 +399,8 @@ Public Class liveSync
                 Mform.MpData.Rows.Add(StatusCheck)
 
             Else
-                LSxmlpath.Load(LSfast_pathnetdeclare(5))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathnetdeclare(5))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
 
@@ -428,8 +428,8 @@ Public Class liveSync
         If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(6), LSfast_pathnetdeclare(6))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
-                LSxmlpath.Load(LSfast_pathdeclare(6))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathdeclare(6))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
 
@@ -448,8 +448,8 @@ Public Class liveSync
                 Dim StatusCheck As String() = {wfb_fuse.progtext.Text, m, LSattrvalue, "Start"}
                 Mform.MpData.Rows.Add(StatusCheck)
             Else
-                LSxmlpath.Load(LSfast_pathnetdeclare(6))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathnetdeclare(6))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
 
@@ -477,8 +477,8 @@ Public Class liveSync
         If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(7), LSfast_pathnetdeclare(7))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
-                LSxmlpath.Load(LSfast_pathdeclare(7))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathdeclare(7))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
 
@@ -498,8 +498,8 @@ Public Class liveSync
                 Mform.MpData.Rows.Add(StatusCheck)
             Else
 
-                LSxmlpath.Load(LSfast_pathnetdeclare(7))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathnetdeclare(7))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
 
@@ -528,8 +528,8 @@ Public Class liveSync
         If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(8), LSfast_pathnetdeclare(8))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
-                LSxmlpath.Load(LSfast_pathdeclare(8))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathdeclare(8))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
 
@@ -549,8 +549,8 @@ Public Class liveSync
                 Mform.MpData.Rows.Add(StatusCheck)
 
             Else
-                LSxmlpath.Load(LSfast_pathnetdeclare(8))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathnetdeclare(8))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
 
@@ -578,8 +578,8 @@ Public Class liveSync
         If File.Exists(If(My.Settings.ipadr = "", LSfast_pathdeclare(9), LSfast_pathnetdeclare(9))) Then
             wfb_fuse.progtext.Text = "Checking slot availabillity.."
             If My.Settings.ipadr = "" Then
-                LSxmlpath.Load(LSfast_pathdeclare(9))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathdeclare(9))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
 
@@ -601,8 +601,8 @@ Public Class liveSync
             Else
 
 
-                LSxmlpath.Load(LSfast_pathnetdeclare(9))
-                LSxmlelement = LSxmlpath.DocumentElement
+                LSxmldoc.Load(LSfast_pathnetdeclare(9))
+                LSxmlelement = LSxmldoc.DocumentElement
                 LSxmlattrnode = LSxmlelement.GetAttributeNode("money")
                 LSattrvalue = LSxmlattrnode.InnerXml
 
@@ -640,26 +640,25 @@ Public Class liveSync
 
     'Sync type Selector General Information
     Sub g_information()
-        Dim gid As String
+        Dim mapname As String
         ' Needs a selected row in MpData. Cell 1 is the map name and cell 0 the slot folder, both
         ' set by validate.
-        gid = Mform.MpData.CurrentRow.Cells(1).Value
-        fb16.Minfo.Text = gid
+        mapname = Mform.MpData.CurrentRow.Cells(1).Value
+        fb16.Minfo.Text = mapname
         Dim savegamefn As String
         savegamefn = Mform.MpData.CurrentRow.Cells(0).Value
         fb16.Sinfo.Text = savegamefn
     End Sub
     'Sync type selector Money Module
     Sub money_module()
-        Dim gid As String
+        Dim moneyText As String
         ' Cell 2 is the money text copied from the save root.
-        gid = Mform.MpData.CurrentRow.Cells(2).Value
-        Dim ScrollingText As String = gid
-        fb16.Button4.Text = ScrollingText
+        moneyText = Mform.MpData.CurrentRow.Cells(2).Value
+        fb16.Button4.Text = moneyText
         ' The save writes numbers with a dot decimal, so they are parsed culture-independently.
         ' If parsing throws, Button4 keeps the raw text set above.
-        Dim valu As Double = Double.Parse(ScrollingText, Globalization.CultureInfo.InvariantCulture)
-        fb16.Button4.Text = valu.ToString
+        Dim money As Double = Double.Parse(moneyText, Globalization.CultureInfo.InvariantCulture)
+        fb16.Button4.Text = money.ToString
 
     End Sub
     'Sync type selector animal module
@@ -893,19 +892,19 @@ Public Class liveSync
 
             'loan
 
-            LSxmlpath.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(0))
-            LSxmlelement = LSxmlpath.DocumentElement
+            LSxmldoc.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(0))
+            LSxmlelement = LSxmldoc.DocumentElement
             LSxmlattrnode = LSxmlelement.GetAttributeNode("loan")
             LSattrvalue = LSxmlattrnode.InnerXml
-            Dim valu As Double = Double.Parse(LSattrvalue, Globalization.CultureInfo.InvariantCulture)
-            Dim ScrollingText As String = valu.ToString
+            Dim loan As Double = Double.Parse(LSattrvalue, Globalization.CultureInfo.InvariantCulture)
+            Dim loanText As String = loan.ToString
 
             ' Compared as a number, so only a loan of exactly 200000 shows the message. Any other
             ' amount, including a partly paid loan, hides it.
-            If valu = "200000" Then
+            If loan = "200000" Then
                 fb16.UIselector1.debtMess.Visible = True
                 ' The euro sign is fixed here and does not follow LSmval.
-                fb16.UIselector1.debtMess.Text = "€ " & ScrollingText & "  You can't borrow money. Make sure to pay it back soon ;)"
+                fb16.UIselector1.debtMess.Text = "€ " & loanText & "  You can't borrow money. Make sure to pay it back soon ;)"
             Else
                 fb16.UIselector1.debtMess.Visible = False
                 fb16.UIselector1.debtMess.Text = "Congratulations ! You are out of Debt and now running on Private Income."
@@ -989,16 +988,16 @@ Public Class liveSync
 
             'loan
 
-            LSxmlpath.Load(pathA)
-            LSxmlelement = LSxmlpath.DocumentElement
+            LSxmldoc.Load(pathA)
+            LSxmlelement = LSxmldoc.DocumentElement
             LSxmlattrnode = LSxmlelement.GetAttributeNode("loan")
             LSattrvalue = LSxmlattrnode.InnerXml
-            Dim valu As Double = Double.Parse(LSattrvalue, Globalization.CultureInfo.InvariantCulture)
-            Dim ScrollingText As String = valu.ToString
+            Dim loan As Double = Double.Parse(LSattrvalue, Globalization.CultureInfo.InvariantCulture)
+            Dim loanText As String = loan.ToString
 
-            If valu = "200000" Then
+            If loan = "200000" Then
                 fb16.UIselector1.debtMess.Visible = True
-                fb16.UIselector1.debtMess.Text = "€ " & ScrollingText & "  You can't borrow money. Make sure to pay it back soon ;)"
+                fb16.UIselector1.debtMess.Text = "€ " & loanText & "  You can't borrow money. Make sure to pay it back soon ;)"
             Else
                 fb16.UIselector1.debtMess.Visible = False
                 fb16.UIselector1.debtMess.Text = "Congratulations ! You are out of Debt and now running on Private Income."
@@ -1031,14 +1030,14 @@ Public Class liveSync
             Dim doc As XDocument = XDocument.Load(LSWinuserspath & LSuserpath & LSdocpath & gid & LSgamexml(1))
             ' Every item needs a className attribute and every Bale item a baleValueScale
             ' attribute, or enumerating this query throws.
-            Dim movie = (From d In doc.Descendants("careerVehicles").Elements("item")
+            Dim bales = (From d In doc.Descendants("careerVehicles").Elements("item")
                             Where d.Attribute("className").Value = "Bale"
                             Select d.Attribute("baleValueScale").Value)
 
             Dim balecount As Integer
-            ' Same counting idiom: balecount ends equal to movie.Count, or 0 when there are no
+            ' Same counting idiom: balecount ends equal to bales.Count, or 0 when there are no
             ' bales. Example: 12 bales give 12 × 314 = 3768.
-            For balecount = 0 To movie.Count - 1
+            For balecount = 0 To bales.Count - 1
             Next
 
             fb16.Bales1.Bcount.Text = balecount.ToString & " Bales"
@@ -1047,12 +1046,12 @@ Public Class liveSync
         Else
 
             Dim doc As XDocument = XDocument.Load(patha)
-            Dim movie = (From d In doc.Descendants("careerVehicles").Elements("item")
+            Dim bales = (From d In doc.Descendants("careerVehicles").Elements("item")
                             Where d.Attribute("className").Value = "Bale"
                             Select d.Attribute("baleValueScale").Value)
 
             Dim balecount As Integer
-            For balecount = 0 To movie.Count - 1
+            For balecount = 0 To bales.Count - 1
             Next
 
             fb16.Bales1.Bcount.Text = balecount.ToString & " Bales"
