@@ -719,10 +719,10 @@ Public Class liveSync
                 ' there are none, so the test below picks elements with exactly three attributes.
                 For i = 0 To zelem.Attributes.Count - 1
                 Next
-                ' i is compared with "3" as a number. Every onCreateLoadedObject element writes
-                ' one of the two texts, so the last element in the file decides what Button4
-                ' shows. Example: 10 sheep give Button6 200 (10 × 20) and Button5 350 (10 × 35).
-                If i = "3" Then
+                ' Every onCreateLoadedObject element writes one of the two texts, so the last
+                ' element in the file decides what Button4 shows. Example: 10 sheep give Button6 200
+                ' (10 × 20) and Button5 350 (10 × 35).
+                If i = 3 Then
                     Dim pval = CStr(zelem.Attribute("numAnimals0"))
                     Dim pv As String = pval * 20
                     Dim cal2 As String = pval * 35
@@ -781,7 +781,7 @@ Public Class liveSync
                 Dim i As Integer
                 For i = 0 To zelem.Attributes.Count - 1
                 Next
-                If i = "3" Then
+                If i = 3 Then
                     Dim pval = CStr(zelem.Attribute("numAnimals0"))
                     Dim pv As String = pval * 20
                     Dim cal2 As String = pval * 35
@@ -899,9 +899,9 @@ Public Class liveSync
             Dim loan As Double = Double.Parse(LSattrvalue, Globalization.CultureInfo.InvariantCulture)
             Dim loanText As String = loan.ToString
 
-            ' Compared as a number, so only a loan of exactly 200000 shows the message. Any other
-            ' amount, including a partly paid loan, hides it.
-            If loan = "200000" Then
+            ' Only a loan of exactly 200000 shows the message. Any other amount, including a
+            ' partly paid loan, hides it.
+            If loan = 200000 Then
                 fb16.UIselector1.debtMess.Visible = True
                 ' The euro sign is fixed here and does not follow LSmval.
                 fb16.UIselector1.debtMess.Text = "€ " & loanText & "  You can't borrow money. Make sure to pay it back soon ;)"
@@ -995,7 +995,7 @@ Public Class liveSync
             Dim loan As Double = Double.Parse(LSattrvalue, Globalization.CultureInfo.InvariantCulture)
             Dim loanText As String = loan.ToString
 
-            If loan = "200000" Then
+            If loan = 200000 Then
                 fb16.UIselector1.debtMess.Visible = True
                 fb16.UIselector1.debtMess.Text = "€ " & loanText & "  You can't borrow money. Make sure to pay it back soon ;)"
             Else
